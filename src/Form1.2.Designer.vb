@@ -1,0 +1,57 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents PanelSLA As System.Windows.Forms.Panel
+    Friend WithEvents Button_Weiter As System.Windows.Forms.Button
+    Friend WithEvents Reiter_KONFIGURATION As System.Windows.Forms.Label
+    Friend WithEvents Reiter_RECHNER As System.Windows.Forms.Label
+    Friend WithEvents Panel_RECHNER As System.Windows.Forms.Panel
+    Friend WithEvents Panel_KONFIGURATION As System.Windows.Forms.Panel
+    Friend WithEvents Reiter_HILFE As System.Windows.Forms.Label
+    Friend WithEvents Reiter_DRUCKEN As System.Windows.Forms.Label
+    Friend WithEvents lblErsatzECOEUR As System.Windows.Forms.Label
+    Friend WithEvents txtErsatzECO As System.Windows.Forms.TextBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents txtErsatzBUSINESS As System.Windows.Forms.TextBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents txtHardware As System.Windows.Forms.TextBox
+    Friend WithEvents lblMarge As System.Windows.Forms.Label
+    Friend WithEvents tbMarge As System.Windows.Forms.TrackBar
+    Friend WithEvents BoxLaufzeit As System.Windows.Forms.GroupBox
+    Friend WithEvents RadioLaufzeit36 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioLaufzeit24 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioLaufzeit12 As System.Windows.Forms.RadioButton
+    Friend WithEvents BoxAnfahrt As System.Windows.Forms.GroupBox
+    Friend WithEvents RadioAnfahrt100 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioAnfahrt50 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioAnfahrt25km As System.Windows.Forms.RadioButton
+    Friend WithEvents CheckSecurityECO As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckVerfügbarkeit247 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckVerfügbarkeitWEF As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckErsatzECO As System.Windows.Forms.CheckBox
+    Friend WithEvents lblServiceeinheit As System.Windows.Forms.Label
+    Friend WithEvents lblVA24hSTANDARD As System.Windows.Forms.Label
+    Friend WithEvents lblSecuritypaketECOEUR As System.Windows.Forms.Label
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents lblGrundkostenSTANDARD As System.Windows.Forms.Label
+    Friend WithEvents lblGrundkostenECO As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents lblOptionenBUSINESS As System.Windows.Forms.Label
+    Friend WithEvents lblOptionenSTANDARD As System.Windows.Forms.Label
+    Friend WithEvents lblOptionenECO As System.Windows.Forms.Label
+    Friend WithEvents lblGrundkostenBUSINESS As System.Windows.Forms.Label
+    Friend WithEvents lblLaufzeitBUSINESS As System.Windows.Forms.Label
+    Friend WithEvents lblLaufzeitSTANDARD As System.Windows.Forms.Label
+    Friend WithEvents lblLaufzeitECO As System.Windows.Forms.Label
+    Friend WithEvents lblGesamtBUSINESS As System.Windows.Forms.Label
+    Friend WithEvents lblGesamtSTANDARD As System.Windows.Forms.Label
+    Friend WithEvents lblGesamtECO As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+End Class
