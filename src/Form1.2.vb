@@ -645,6 +645,7 @@ Partial Public Class Form1
         txtExpress.Text = VA24hSTANDARD.ToString("0.00")
         txtKONFIGSecuritypaketECO.Text = SecurityPaketECO.ToString("0.00")
         txtAnteilErsatzBusiness.Text = AnteilErsatzBusiness
+        ErsatzBusinessnachAnteilberechnen()
 
         ' Recalculates all prices from the defaults just stored.
         Zellenfuellen()
