@@ -59,7 +59,8 @@ Partial Class Form3
             "24h Entstörzeit" & vbCrLf & _
             "24/7 Support-Telefon" & vbCrLf & _
             "inkl. Helpdesk" & vbCrLf & _
-            "Serviceverfügbarkeit Mo-Fr 8-18 Uhr" & vbCrLf & _
+            "Serviceverfügbarkeit" & vbCrLf & _
+            "Mo-Fr 8-18 Uhr" & vbCrLf & _
             "" & vbCrLf & _
             "Leistungen pro Jahr" & vbCrLf & _
             "1x Systemupdate" & vbCrLf & _
@@ -98,7 +99,8 @@ Partial Class Form3
             "12h Entstörzeit" & vbCrLf & _
             "24/7 Support-Telefon" & vbCrLf & _
             "inkl. Helpdesk" & vbCrLf & _
-            "Serviceverfügbarkeit Mo-Fr 8-18 Uhr" & vbCrLf & _
+            "Serviceverfügbarkeit" & vbCrLf & _
+            "Mo-Fr 8-18 Uhr" & vbCrLf & _
             "" & vbCrLf & _
             "Leistungen pro Jahr" & vbCrLf & _
             "1x Systemupdate" & vbCrLf & _
@@ -137,7 +139,8 @@ Partial Class Form3
             "4h Entstörzeit" & vbCrLf & _
             "24/7 Support-Telefon" & vbCrLf & _
             "inkl. Helpdesk" & vbCrLf & _
-            "Serviceverfügbarkeit Mo-Sa 8-18 Uhr" & vbCrLf & _
+            "Serviceverfügbarkeit" & vbCrLf & _
+            "Mo-Sa 8-18 Uhr" & vbCrLf & _
             "" & vbCrLf & _
             "Leistungen pro Jahr" & vbCrLf & _
             "2x Systemupdate" & vbCrLf & _
