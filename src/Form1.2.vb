@@ -161,8 +161,8 @@ Partial Public Class Form1
         ' "GRUNDKOSTEN (monatlich) ECO"
         ' Anwender: (a) abzgl.Laufzeitrabatt (b) abzgl.Angebotssubventionierung (wird Schrittweise berechnet)        
         Step1 = AngebotsSubventionierungsProzent / 100
-        ' The subsidy percent becomes a factor above 1; for example, 5 gives 1.05.
-        FaktorSubvention = 1 + Step1
+        ' Both percents become factors below 1 that are deducted; for example, 5 gives 0.95.
+        FaktorSubvention = 1 - Step1
 
         Step1 = LaufzeitProzent / 100
         FaktorLaufzeit = 1 - Step1
@@ -172,8 +172,8 @@ Partial Public Class Form1
         Step3 = Step1 + Step2 + Anfahrt
         ' Laufzeit cancels out here, so the monthly base is the yearly cost divided by 12, and the
         ' term only changes the term sums. With Hardware 5000, Serviceeinheit 20, Anfahrt 20 and
-        ' Marge 13: (500 + 80 + 20) / 12 × 1.13 = 56.50 with no subsidy.
-        Step4 = Step3 * Laufzeit / 12 / Laufzeit * MargeProzent * FaktorSubvention
+        ' Marge 13: (500 + 80 + 20) / 12 × 1.13 = 56.50 with no subsidy and no term discount.
+        Step4 = Step3 * Laufzeit / 12 / Laufzeit * MargeProzent * FaktorSubvention * FaktorLaufzeit
 
         GrundkostenECO = Math.Round(Step4, 2)
         lblGrundkostenECO.Text = GrundkostenECO.ToString("0.00") & " EUR"
@@ -187,7 +187,7 @@ Partial Public Class Form1
         Step2 = Serviceeinheit * 6
         Step3 = 2 * Anfahrt
         Step4 = Step1 + Step2 + Step3 + VA24hSTANDARD
-        Step5 = Step4 * Laufzeit / 12 / Laufzeit * MargeProzent * FaktorSubvention
+        Step5 = Step4 * Laufzeit / 12 / Laufzeit * MargeProzent * FaktorSubvention * FaktorLaufzeit
         GrundkostenSTANDARD = Math.Round(Step5, 2)
         lblGrundkostenSTANDARD.Text = GrundkostenSTANDARD.ToString("0.00") & " EUR"
         ' ########################################################################################
@@ -201,7 +201,7 @@ Partial Public Class Form1
         Step2 = Serviceeinheit * 8
         Step3 = 4 * Anfahrt
         Step4 = Step1 + Step2 + Step3
-        Step5 = Step4 * Laufzeit / 12 / Laufzeit * MargeProzent * FaktorSubvention
+        Step5 = Step4 * Laufzeit / 12 / Laufzeit * MargeProzent * FaktorSubvention * FaktorLaufzeit
 
         GrundkostenBUSINESS = Math.Round(Step5, 2)
         lblGrundkostenBUSINESS.Text = GrundkostenBUSINESS.ToString("0.00") & " EUR"

@@ -37,9 +37,9 @@ Partial Public Class Form1
             checkAngebotSubventionierung.Visible = False
             CheckLaufzeitRabatt.Visible = False
         ElseIf checkErweiterteOptionen.Checked = True Then
-            ' Turning the option back on shows only the group box. The two discount checkboxes
-            ' keep whatever visibility they had.
             BoxErweiterteOptionen.Visible = True
+            checkAngebotSubventionierung.Visible = True
+            CheckLaufzeitRabatt.Visible = True
         End If
     End Sub
 
@@ -96,9 +96,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub txtPLZ_TextChanged(sender As Object, e As EventArgs) Handles txtPLZ.TextChanged
-        ' The postcode is kept as an Integer, so leading zeros are lost ("01234" becomes 1234).
-        ' Val ignores blanks ("12 345" becomes 12345) and gives 0 for empty or non-numeric text.
-        My.Settings.PLZ = CInt(Val(txtPLZ.Text))
+        ' The postcode is kept as typed, so leading zeros stay ("01234").
+        My.Settings.PLZ = txtPLZ.Text
         My.Settings.Save()
         My.Settings.Reload()
     End Sub
@@ -165,9 +164,9 @@ Partial Public Class Form1
     End Sub
 
     Private Sub txtKONFIGSecuritypaketECO_TextChanged(sender As Object, e As EventArgs) Handles txtKONFIGSecuritypaketECO.TextChanged
-        ' There is no CInt here, so decimals are kept: "12.5" gives 12.5. Because Val stops at the
-        ' comma, "12,5" gives 12.
-        SecurityPaketECO = Val(txtKONFIGSecuritypaketECO.Text)
+        ' There is no CInt here, so decimals are kept. Val reads only "." as the decimal separator,
+        ' so a decimal comma becomes one first: "12,5" and "12.5" both give 12.5.
+        SecurityPaketECO = Val(txtKONFIGSecuritypaketECO.Text.Replace(",", "."))
         My.Settings.Securitypaket = SecurityPaketECO
         My.Settings.Save()
         My.Settings.Reload()

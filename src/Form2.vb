@@ -16,6 +16,7 @@ Public Class Form2
         Dim screenGraphic As Graphics = Me.CreateGraphics()
         ' Passing the screen Graphics gives the bitmap the screen's resolution. The bitmap is
         ' window-sized, so the part outside the client area stays empty.
+        If formImage IsNot Nothing Then formImage.Dispose()
         formImage = New Bitmap(Me.Width, Me.Height, screenGraphic)
         Dim MemGraphic As Graphics = Graphics.FromImage(formImage)
         Dim dc1 As IntPtr = screenGraphic.GetHdc

@@ -145,10 +145,10 @@ Namespace My
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(), _
-         Global.System.Configuration.DefaultSettingValueAttribute("0")> _
-        Public Property PLZ() As Integer
+         Global.System.Configuration.DefaultSettingValueAttribute("")> _
+        Public Property PLZ() As String
             Get
-                Return CType(Me("PLZ"), Integer)
+                Return CType(Me("PLZ"), String)
             End Get
             Set
                 Me("PLZ") = value

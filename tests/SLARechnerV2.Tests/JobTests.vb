@@ -83,8 +83,8 @@ Public Class JobTests
             form.txtFirma2.Text = "Erika Muster"
             form.txtTelefon.Text = "030 123456"
             form.txtStrasse.Text = "Hauptstrasse 1"
-            form.txtPLZ.Text = "10115"
-            form.txtOrt.Text = "Berlin"
+            form.txtPLZ.Text = "01067"
+            form.txtOrt.Text = "Dresden"
         End Using
 
         Settings.Reload()
@@ -96,8 +96,8 @@ Public Class JobTests
             Assert.Equal("Erika Muster", form.txtFirma2.Text)
             Assert.Equal("030 123456", form.txtTelefon.Text)
             Assert.Equal("Hauptstrasse 1", form.txtStrasse.Text)
-            Assert.Equal("10115", form.txtPLZ.Text)
-            Assert.Equal("Berlin", form.txtOrt.Text)
+            Assert.Equal("01067", form.txtPLZ.Text)
+            Assert.Equal("Dresden", form.txtOrt.Text)
         End Using
     End Sub
 
@@ -125,6 +125,11 @@ Public Class JobTests
 
             form.checkErweiterteOptionen.Checked = True
             Assert.True(form.BoxErweiterteOptionen.Visible)
+            Assert.True(form.checkAngebotSubventionierung.Visible)
+            Assert.True(form.CheckLaufzeitRabatt.Visible)
+            ' The tab shows a stored 4.5 as "4,50" under a German culture; the comma must not cut it.
+            form.txtKONFIGSecuritypaketECO.Text = "4,50"
+            Assert.Equal(4.5, Settings.Securitypaket)
 
             form.button_DefaultWerte.PerformClick()
             Assert.Equal(80, Settings.Stundenlohn)
@@ -194,7 +199,7 @@ Public Class JobTests
         Dim folder As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Personal), "PDF")
         Dim before As Integer = If(Directory.Exists(folder), Directory.GetFiles(folder, "*.pdf").Length, 0)
         Dim preview As PrintPreviewDialog = Nothing
-        Settings.Reset()
+        ResetSettings()
         Using sheet As New Form2(), timer As New Timer() With {.Interval = 500}
             AddHandler timer.Tick, Sub()
                                        timer.Stop()

@@ -10,9 +10,17 @@ Friend Module Program
         End Get
     End Property
 
+    ' Mono's Reset only resets the values in memory; deleting the stored file resets them for good.
+    Friend Sub ResetSettings()
+        For Each file As String In Directory.GetFiles(Environment.GetEnvironmentVariable("XDG_DATA_HOME"), "user.config", SearchOption.AllDirectories)
+            IO.File.Delete(file)
+        Next
+        Settings.Reset()
+    End Sub
+
     ' Resets the stored settings and opens Form1 as the program does at start.
     Friend Function StartForm1() As Form1
-        Settings.Reset()
+        ResetSettings()
         Dim form As New Form1()
         form.Show()
         Application.DoEvents()

@@ -56,6 +56,25 @@ Public Class RuleTests
     End Sub
 
     <Fact>
+    Public Sub SubsidyAndTermDiscountLowerTheBasePrices()
+        Using form As Form1 = StartForm1()
+            Raise(form.Reiter_KONFIGURATION, "OnClick")
+            form.checkErweiterteOptionen.Checked = True
+            form.txtAngebotsSubventionierung.Text = "10"
+            form.checkAngebotSubventionierung.Checked = True
+            Settings.LaufzeitRabatt = 5
+            form.CheckLaufzeitRabatt.Checked = True
+            Raise(form.Reiter_RECHNER, "OnClick")
+            form.txtHardware.Text = "6000"
+
+            ' (600 + 80 + 20) / 12 × 1.13 × 0.90 × 0.95
+            Assert.Equal(Euro(56.36), form.lblGrundkostenECO.Text)
+            ' (600 + 120 + 40 + 80) / 12 × 1.13 × 0.90 × 0.95
+            Assert.Equal(Euro(67.63), form.lblGrundkostenSTANDARD.Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub AmountFieldsTakeOnlyDigitsBackspaceAndSpace()
         Using form As Form1 = StartForm1()
             Dim fields = {form.txtHardware, form.txtErsatzBUSINESS, form.txtErsatzECO, form.txtPLZ, form.txtStundenlohn,
@@ -82,7 +101,7 @@ Public Class RuleTests
     <InlineData(True, False, "Mo-So + Ft 8-18 Uhr", "Mo-So + Ft  8-18 Uhr", True)>
     <InlineData(True, True, "24h 7 Tage/Woche", "24h 7 Tage/Woche", True)>
     Public Sub SheetNamesTheAvailability(ByVal wef As Boolean, ByVal service247 As Boolean, ByVal eco As String, ByVal business As String, ByVal bold As Boolean)
-        Settings.Reset()
+        ResetSettings()
         Settings.CheckWEF = wef
         Settings.CheckService247 = service247
         Using sheet As New Form2()
@@ -95,7 +114,7 @@ Public Class RuleTests
 
     <Fact>
     Public Sub SheetShowsOnlyChosenLevelsAndOptionLines()
-        Settings.Reset()
+        ResetSettings()
         Settings.DruckECO = False
         Settings.DruckBUSINESS = False
         Settings.CheckSecurityPaketECO = False
