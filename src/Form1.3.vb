@@ -191,9 +191,17 @@ Partial Public Class Form1
         ErsatzBusiness = (Hardware * AnteilErsatzBusiness)
     End Sub
 
+    Private Sub txtProzentLaufzeitRabatt_TextChanged(sender As Object, e As EventArgs) Handles txtProzentLaufzeitRabatt.TextChanged
+        My.Settings.LaufzeitRabatt = CInt(Val(txtProzentLaufzeitRabatt.Text))
+        My.Settings.Save()
+        My.Settings.Reload()
+        Zellenfuellen()
+    End Sub
+
     Private Sub txtAngebotsSubventionierung_TextChanged(sender As Object, e As EventArgs) Handles txtAngebotsSubventionierung.TextChanged
-        ' Only the setting changes here. The field AngebotsSubventionierungsProzent picks up the
-        ' stored value only when checkAngebotSubventionierung is switched on.
+        ' Only the setting changes here, as for the term discount. The field
+        ' AngebotsSubventionierungsProzent picks up the stored value only when
+        ' checkAngebotSubventionierung is switched on.
         My.Settings.Angebotssubventionierung = CInt(Val(txtAngebotsSubventionierung.Text))
         My.Settings.Save()
         My.Settings.Reload()

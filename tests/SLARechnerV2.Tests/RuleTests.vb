@@ -62,7 +62,7 @@ Public Class RuleTests
             form.checkErweiterteOptionen.Checked = True
             form.txtAngebotsSubventionierung.Text = "10"
             form.checkAngebotSubventionierung.Checked = True
-            Settings.LaufzeitRabatt = 5
+            form.txtProzentLaufzeitRabatt.Text = "5"
             form.CheckLaufzeitRabatt.Checked = True
             Raise(form.Reiter_RECHNER, "OnClick")
             form.txtHardware.Text = "6000"
