@@ -199,9 +199,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub txtAngebotsSubventionierung_TextChanged(sender As Object, e As EventArgs) Handles txtAngebotsSubventionierung.TextChanged
-        ' Only the setting changes here, as for the term discount. The field
-        ' AngebotsSubventionierungsProzent picks up the stored value only when
-        ' checkAngebotSubventionierung is switched on.
+        ' Only the setting changes here. The field AngebotsSubventionierungsProzent picks up the
+        ' stored value only when checkAngebotSubventionierung is switched on.
         My.Settings.Angebotssubventionierung = CInt(Val(txtAngebotsSubventionierung.Text))
         My.Settings.Save()
         My.Settings.Reload()
