@@ -320,37 +320,37 @@ Partial Public Class Form1
     End Sub
 
 
-    Private sub Reiter_RECHNER_MouseHover(sender As System.Object, e As System.EventArgs) Handles Reiter_RECHNER.MouseHover
+    Private Sub Reiter_RECHNER_MouseHover(sender As System.Object, e As System.EventArgs) Handles Reiter_RECHNER.MouseHover
         Reiter_RECHNER.Font = New System.Drawing.Font(Reiter_RECHNER.Font, FontStyle.Underline)
-    End sub
+    End Sub
 
-    Private sub Reiter_RECHNER_MouseLeave(sender As System.Object, e As System.EventArgs) Handles Reiter_RECHNER.MouseLeave
+    Private Sub Reiter_RECHNER_MouseLeave(sender As System.Object, e As System.EventArgs) Handles Reiter_RECHNER.MouseLeave
         Reiter_RECHNER.Font = New System.Drawing.Font(Reiter_RECHNER.Font, FontStyle.Regular)
-    End sub
+    End Sub
 
-    Private sub Reiter_BEISPIEL_MouseHover(sender As System.Object, e As System.EventArgs) Handles Reiter_KONFIGURATION.MouseHover
+    Private Sub Reiter_KONFIGURATION_MouseHover(sender As System.Object, e As System.EventArgs) Handles Reiter_KONFIGURATION.MouseHover
         Reiter_KONFIGURATION.Font = New System.Drawing.Font(Reiter_KONFIGURATION.Font, FontStyle.Underline)
-    End sub
+    End Sub
 
-    Private sub Reiter_BEISPIEL_MouseLeave(sender As System.Object, e As System.EventArgs) Handles Reiter_KONFIGURATION.MouseLeave
+    Private Sub Reiter_KONFIGURATION_MouseLeave(sender As System.Object, e As System.EventArgs) Handles Reiter_KONFIGURATION.MouseLeave
         Reiter_KONFIGURATION.Font = New System.Drawing.Font(Reiter_KONFIGURATION.Font, FontStyle.Regular)
-    End sub
+    End Sub
 
-    Private sub Reiter_KONFIGRATION_MouseHover(sender As System.Object, e As System.EventArgs) Handles Reiter_DRUCKEN.MouseHover
+    Private Sub Reiter_DRUCKEN_MouseHover(sender As System.Object, e As System.EventArgs) Handles Reiter_DRUCKEN.MouseHover
         Reiter_DRUCKEN.Font = New System.Drawing.Font(Reiter_DRUCKEN.Font, FontStyle.Underline)
-    End sub
+    End Sub
 
-    Private sub Reiter_KONFIGRATION_MouseLeave(sender As System.Object, e As System.EventArgs) Handles Reiter_DRUCKEN.MouseLeave
+    Private Sub Reiter_DRUCKEN_MouseLeave(sender As System.Object, e As System.EventArgs) Handles Reiter_DRUCKEN.MouseLeave
         Reiter_DRUCKEN.Font = New System.Drawing.Font(Reiter_DRUCKEN.Font, FontStyle.Regular)
-    End sub
+    End Sub
 
-    Private sub Reiter_HILFE_MouseHover(sender As System.Object, e As System.EventArgs) Handles Reiter_HILFE.MouseHover
+    Private Sub Reiter_HILFE_MouseHover(sender As System.Object, e As System.EventArgs) Handles Reiter_HILFE.MouseHover
         Reiter_HILFE.Font = New System.Drawing.Font(Reiter_HILFE.Font, FontStyle.Underline)
-    End sub
+    End Sub
 
-    Private sub Reiter_HILFE_MouseLeave(sender As System.Object, e As System.EventArgs) Handles Reiter_HILFE.MouseLeave
+    Private Sub Reiter_HILFE_MouseLeave(sender As System.Object, e As System.EventArgs) Handles Reiter_HILFE.MouseLeave
         Reiter_HILFE.Font = New System.Drawing.Font(Reiter_HILFE.Font, FontStyle.Regular)
-    End sub
+    End Sub
 
     Private Sub Panel_RECHNER_Paint(sender As System.Object, e As System.Windows.Forms.PaintEventArgs) Handles Panel_RECHNER.Paint
 
